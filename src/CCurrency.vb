@@ -210,8 +210,8 @@ Public Class CCurrency
         DigitPart = a(0)
         l = DigitPart.Length
         I = l - 3
-        While I > 0
-            DigitPart = DigitPart.Insert(I, ",")
+        While I > IIf(Value < 0, 1, 0)
+            DigitPart = DigitPart.Insert(I, DigitChar)
             I = I - 3
         End While
         Return DigitPart & IIf(dec <> "", DecimalChar & dec, Nothing)

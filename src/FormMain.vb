@@ -372,7 +372,7 @@ Partial Public Class FormMain
             sbData.Append("Jumlah Uang Tabungan = " & CCurrency.FormatDigitGrouping(nudJumlahUangTabungan.Value, ",", ".") & vbCrLf)
             sbData.Append("Jumlah Uang Deposito = " & CCurrency.FormatDigitGrouping(nudJumlahUangDeposito.Value, ",", ".") & vbCrLf)
             sbData.Append("Jumlah Piutang = " & CCurrency.FormatDigitGrouping(nudJumlahPiutang.Value, ",", ".") & vbCrLf)
-            sbData.Append("Jumlah Lain-Lain (Seperti saham,obligasi,dll) = " & CCurrency.FormatDigitGrouping(nudJumlahUangTabungan.Value, ",", ".") & vbCrLf)
+            sbData.Append("Jumlah Lain-Lain (Seperti saham,obligasi,dll) = " & CCurrency.FormatDigitGrouping(nudJumlahUangSimpananDll.Value, ",", ".") & vbCrLf)
 
             sbData.Append("Sehingga, Total Uang Simpanan = " & CCurrency.FormatDigitGrouping(TotalUangSimpanan, ",", ".") & vbCrLf)
 
@@ -522,8 +522,8 @@ Partial Public Class FormMain
         PendapatanBersihPerTahun = CCurrency.RemoveFormatDigitGrouping(txtPendapatanBersihPerTahun.Text, ",")
 
         '===calc
-        ZakatProfesiPerBulan = 0.025 * PendapatanBersihPerBulan
-        ZakatProfesiPerTahun = 0.025 * PendapatanBersihPerTahun
+        ZakatProfesiPerBulan = IIf(Nishab > PendapatanBersihPerTahun, 0, 0.025 * PendapatanBersihPerBulan)
+        ZakatProfesiPerTahun = IIf(Nishab > PendapatanBersihPerTahun, 0, 0.025 * PendapatanBersihPerTahun)
 
 
         '======== FORMAT OUTPUT =========
@@ -645,7 +645,7 @@ Partial Public Class FormMain
         '===calc
         '--perhitungan zakat jika menggunakan penghasilan bersih (value after tax)
         '--persentase zakat penghasilan kotor 5%, sedangkan penghasilan bersih(net 10%)
-        ZakatInvestasi = IIf(rbPenghasilanBersih.Checked, 0.1 * Penghasilan, 0.05 * Penghasilan)
+        ZakatInvestasi = IIf(Nishab > Penghasilan, 0, IIf(rbPenghasilanBersih.Checked, 0.1 * Penghasilan, 0.05 * Penghasilan))
 
         '======== FORMAT OUTPUT =========
 
