@@ -19,8 +19,8 @@ Public Class CCurrency
         sisa = CurrLen - 3
 
         ' Dots are inserted from the rightmost position leftward so that earlier insert
-        ' positions stay valid.
-        While sisa > 0
+        ' positions stay valid; a minus sign is not a digit, so no dot goes right after it.
+        While sisa > IIf(Value < 0, 1, 0)
             ValueStr = ValueStr.Insert(sisa, ".")
             sisa = sisa - 3
         End While
@@ -93,15 +93,15 @@ Public Class CCurrency
         Dim sepator As String = "."
         If (number.Contains(".")) Then
             sepator = ","
-            ' Only the text after the first mark is kept as the fraction, and it goes through
-            ' this function again.
+            ' Only the text after the first mark is kept as the fraction, as it is, so its
+            ' leading zeros stay and it is not grouped.
             csd = Split(number, ".")(1)
-            csd = "." & FormatNoPrefix(csd)
+            csd = "." & csd
             number = Split(number, ".")(0)
         ElseIf (number.Contains(",")) Then
             sepator = "."
             csd = Split(number, ",")(1)
-            csd = "," & FormatNoPrefix(csd)
+            csd = "," & csd
             number = Split(number, ",")(0)
         End If
         'removing leading zeros
@@ -317,10 +317,13 @@ Public Class CCurrency
         Next 'I
         ' Compare mode 1 makes these searches case-insensitive. When digits four to six are
         ' all zero the loop leaves "Juta  Ribu " with two spaces, and this drops the empty
-        ' thousands word.
+        ' thousands word; likewise "Milyar  Juta" drops an empty millions word.
         t = InStr(1, Result, "juta  ribu", 1)
 
         If (t > 0) Then Result = Mid(Result, 1, t - 1) & "juta " & Mid(Result, t + 10)
+
+        t = InStr(1, Result, "milyar  juta", 1)
+        If (t > 0) Then Result = Mid(Result, 1, t - 1) & "milyar " & Mid(Result, t + 12)
 
         t = InStr(1, Result, "satu ribu", 1)
         ' A leading "satu ribu" becomes "seribu"; Mid from 10 keeps everything after those

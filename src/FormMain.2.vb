@@ -9,6 +9,7 @@ Partial Public Class FormMain
 
         ' Clearing the result tab first means each run shows only its own output and never stacks
         ' a second result view on top of an older one.
+        If Me.tpResultZakatHadiah.HasChildren Then Me.tpResultZakatHadiah.Controls(0).Dispose()
         Me.tpResultZakatHadiah.Controls.Clear()
 
         ' Setting Parent adds the view to the result tab, and Dock Fill makes it cover the whole
@@ -248,6 +249,7 @@ Partial Public Class FormMain
 
     Private Sub Hitung_ZakatNiaga()
 
+        If Me.tpResultZakatNiaga.HasChildren Then Me.tpResultZakatNiaga.Controls(0).Dispose()
         Me.tpResultZakatNiaga.Controls.Clear()
 
         Dim uc As New UCRichText(vbLf & vbLf, False, Nothing, "", Nothing, Nothing)
@@ -375,6 +377,7 @@ Partial Public Class FormMain
 
     Private Sub Hitung_ZakatPertanian()
 
+        If Me.tpResultZakatPertanian.HasChildren Then Me.tpResultZakatPertanian.Controls(0).Dispose()
         Me.tpResultZakatPertanian.Controls.Clear()
 
         Dim uc As New UCRichText(vbLf & vbLf, False, Nothing, "", Nothing, Nothing)
@@ -606,9 +609,9 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' This is the end of the change chain. Any edit to savings or metals ripples through the
-    ''' totals to here and refreshes the nishab status label.
+    ''' totals to here and refreshes the nishab status label, as does a new gold nishab.
     ''' </summary>
-    Private Sub txtTotalHarta_TextChanged(sender As Object, e As EventArgs) Handles txtTotalHarta.TextChanged
+    Private Sub txtTotalHarta_TextChanged(sender As Object, e As EventArgs) Handles txtTotalHarta.TextChanged, txtNishabEmas.TextChanged
         Dim NishabEmas = CCurrency.RemoveFormatDigitGrouping(txtNishabEmas.Text, ",")
         Dim TotalHarta = CCurrency.RemoveFormatDigitGrouping(txtTotalHarta.Text, ",")
         ' A total of zero always shows as below the nishab, even when the nishab itself is zero,
@@ -665,7 +668,7 @@ Partial Public Class FormMain
         Me.Hitung_PendapatanBersih()
     End Sub
 
-    Private Sub txtPendapatanBersihPerTahun_TextChanged(sender As Object, e As EventArgs) Handles txtPendapatanBersihPerTahun.TextChanged
+    Private Sub txtPendapatanBersihPerTahun_TextChanged(sender As Object, e As EventArgs) Handles txtPendapatanBersihPerTahun.TextChanged, txtNishabZakatProfesi.TextChanged
         Dim NishabZakatProfesi = CCurrency.RemoveFormatDigitGrouping(txtNishabZakatProfesi.Text, ",")
         Dim PendapatanBersihPerTahun = CCurrency.RemoveFormatDigitGrouping(txtPendapatanBersihPerTahun.Text, ",")
         ' A net yearly income of zero always counts as below the nishab. A negative value is also

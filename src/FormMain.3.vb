@@ -185,13 +185,13 @@ Partial Public Class FormMain
 
     '--------------------------------------------------------------------------------
     Private Sub nudHargaHasilPertanianPerKg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHargaHasilPertanianPerKg.ValueChanged
-        ' Only the kg nishab is refreshed here. The crop value in currency is recomputed only when
-        ' the kg amount changes.
+        ' The kg nishab is refreshed here; the crop value in currency is recomputed by
+        ' nudHasilPertanianDlmKg_ValueChanged, which handles this price too.
         Hitung_NishabZakatPertanian()
     End Sub
 
     '--------------------------------------------------------------------------------
-    Private Sub nudHasilPertanianDlmKg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHasilPertanianDlmKg.ValueChanged
+    Private Sub nudHasilPertanianDlmKg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHasilPertanianDlmKg.ValueChanged, nudHargaHasilPertanianPerKg.ValueChanged
         'Hitung Hasil Pertanian Dalam Mata Uang
         txtHasilPertanianDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudHasilPertanianDlmKg.Value * nudHargaHasilPertanianPerKg.Value), ",", ".")
     End Sub
@@ -229,10 +229,10 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' This is the last step of the trade chain: an input change updates a total, which updates the
-    ''' net total, which fires this handler. It runs only when the net total text changes, so it
-    ''' compares against whatever nishab text is shown at that moment.
+    ''' net total, which fires this handler. It also runs when the nishab text changes, so the
+    ''' status follows a new gold price too.
     ''' </summary>
-    Private Sub txtTotalKekayaanBersih_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTotalKekayaanBersih.TextChanged
+    Private Sub txtTotalKekayaanBersih_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTotalKekayaanBersih.TextChanged, txtNishabEmasZakatNiaga.TextChanged
         ' Figures move between steps as formatted text and are turned back into numbers by
         ' removing the "," grouping, so each text box must keep the format that
         ' FormatDigitGrouping writes.

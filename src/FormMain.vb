@@ -146,6 +146,7 @@ Partial Public Class FormMain
         '======================================
 
         'init tampilan tab hasil
+        If tpResultZakatFitrahFidyah.HasChildren Then tpResultZakatFitrahFidyah.Controls(0).Dispose()
         tpResultZakatFitrahFidyah.Controls.Clear()
         Dim uc As New UCRichText(vbLf & vbLf, False, Nothing, "", Nothing, Nothing)
         uc.Parent = tpResultZakatFitrahFidyah
@@ -287,6 +288,7 @@ Partial Public Class FormMain
         '======================================
 
         'init tampilan tab hasil
+        If tpResultZakatMaal.HasChildren Then tpResultZakatMaal.Controls(0).Dispose()
         tpResultZakatMaal.Controls.Clear()
         ' The old result control is removed before a new one is added, so only one result box
         ' fills the tab.
@@ -471,8 +473,8 @@ Partial Public Class FormMain
         '--formatting
         If uc.txtContent.Lines.Length > 0 Then
             ' For a single type the header is one line, in both the above-nishab and below-nishab
-            ' branches.
-            If TipeZakat <> EZakatType.Semua Then
+            ' branches, and so is the below-nishab Semua header.
+            If TipeZakat <> EZakatType.Semua Or Nishab > (TotalUangSimpanan + TotalLogamMulia) Then
                 uc.txtContent.Select(0, uc.txtContent.Lines(0).Length)
             Else
                 ' This uses the same four-line count as the fitrah tab. It follows the
@@ -498,6 +500,7 @@ Partial Public Class FormMain
         '======================================
 
         'init tampilan tab hasil
+        If tpResultZakatProfesi.HasChildren Then tpResultZakatProfesi.Controls(0).Dispose()
         tpResultZakatProfesi.Controls.Clear()
         ' A new result box replaces the previous one on every calculation.
         Dim uc As New UCRichText(vbLf & vbLf, False, Nothing, "", Nothing, Nothing)
@@ -621,6 +624,7 @@ Partial Public Class FormMain
         '======================================
 
         'init tampilan tab hasil
+        If tpResultZakatInvestasi.HasChildren Then tpResultZakatInvestasi.Controls(0).Dispose()
         tpResultZakatInvestasi.Controls.Clear()
         ' A new result box replaces the previous one on every calculation.
         Dim uc As New UCRichText(vbLf & vbLf, False, Nothing, "", Nothing, Nothing)

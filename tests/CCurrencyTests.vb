@@ -6,6 +6,7 @@ Public Class CCurrencyTests
         Assert.Equal("Rp 1.234.567", CCurrency.Format(1234567L))
         Assert.Equal("Rp 0", CCurrency.Format(0L))
         Assert.Equal("$ 123", CCurrency.Format(123L, "$"))
+        Assert.Equal("Rp -123", CCurrency.Format(-123L))
         Assert.Equal("-Rp 1.234", CCurrency.Format("-1234"))
         Assert.Equal("Rp 12", CCurrency.Format("0012"))
         Assert.Equal("abc", CCurrency.Format("abc"))
@@ -16,6 +17,7 @@ Public Class CCurrencyTests
         Assert.Equal("1,234,567.5", CCurrency.FormatNoPrefix("1234567.5"))
         Assert.Equal("1.234.567,5", CCurrency.FormatNoPrefix("1234567,5"))
         Assert.Equal("-1.234", CCurrency.FormatNoPrefix("-1234"))
+        Assert.Equal("1.05", CCurrency.FormatNoPrefix("1.05"))
     End Sub
 
     <Fact>
@@ -54,6 +56,7 @@ Public Class CCurrencyTests
         Assert.Equal("sepuluhriburupiah", Words(CCurrency.ToWords(10000)))
         Assert.Equal("satujutarupiah", Words(CCurrency.ToWords(1000000)))
         Assert.Equal("satujutaseriburupiah", Words(CCurrency.ToWords(1001000)))
+        Assert.Equal("satumilyarrupiah", Words(CCurrency.ToWords(1000000000)))
         Assert.Equal("satujutaduaratustigapuluhempatribulimaratusenampuluhtujuhrupiah", Words(CCurrency.ToWords(1234567)))
     End Sub
 

@@ -32,6 +32,11 @@ Public Class MaalTests
             Assert.Equal("10,000,000", Find(f, "txtJumlahEmasDlmMataUang").Text)
             Assert.Equal("68,500,000", Find(f, "txtTotalHarta").Text)
             Assert.Equal("Belum melebihi nishab", Find(f, "lbNishabStatusZakatMaal").Text)
+
+            ' With no gold held, only the nishab follows the gold price.
+            SetValue(f, "nudJumlahEmasDlmGr", 0)
+            SetValue(f, "nudHargaEmas1Gr", 600000)
+            Assert.Equal("Sudah melebihi nishab", Find(f, "lbNishabStatusZakatMaal").Text)
         Finally
             CloseAll()
         End Try

@@ -19,6 +19,8 @@ Public Class NiagaTests
             SetValue(f, "nudKerugian", 20000000)
             Assert.Equal("85,000,000", Find(f, "txtTotalKekayaanBersih").Text)
             Assert.Equal("Sudah melebihi nishab", Find(f, "lbStatusNishabZakatNiaga").Text)
+            SetValue(f, "nudHargaEmas1GrZakatNiaga", 1100000)
+            Assert.Equal("Belum melebihi nishab", Find(f, "lbStatusNishabZakatNiaga").Text)
             SetValue(f, "nudKerugian", 120000000)
             Assert.Equal("-15,000,000", Find(f, "txtTotalKekayaanBersih").Text)
             Assert.Equal("Belum melebihi nishab", Find(f, "lbStatusNishabZakatNiaga").Text)

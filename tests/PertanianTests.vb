@@ -11,6 +11,8 @@ Public Class PertanianTests
             Assert.Equal("1,500", Find(f, "txtNishabZakatHasilPertanianDlmKg").Text)
             SetValue(f, "nudHasilPertanianDlmKg", 2000)
             Assert.Equal("12,000,000", Find(f, "txtHasilPertanianDlmMataUang").Text)
+            SetValue(f, "nudHargaHasilPertanianPerKg", 3000)
+            Assert.Equal("6,000,000", Find(f, "txtHasilPertanianDlmMataUang").Text)
         Finally
             CloseAll()
         End Try

@@ -14,6 +14,8 @@ Public Class ProfesiTests
             Assert.Equal("5,000,000", Find(f, "txtPendapatanBersihPerBulan").Text)
             Assert.Equal("60,000,000", Find(f, "txtPendapatanBersihPerTahun").Text)
             Assert.Equal("Sudah melebihi nishab", Find(f, "lbNishabStatusZakatProfesi").Text)
+            SetValue(f, "nudHargaBeras1kg", 200000)
+            Assert.Equal("Belum melebihi nishab", Find(f, "lbNishabStatusZakatProfesi").Text)
 
             SetValue(f, "nudPengeluaranPerBulan", 8500000)
             Assert.Equal("-500,000", Find(f, "txtPendapatanBersihPerBulan").Text)
