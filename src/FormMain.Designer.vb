@@ -179,7 +179,7 @@ Partial Public Class FormMain
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents nudHargaBeras1KgZakatHadiah As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btInfoNishabZakatHadiah As System.Windows.Forms.Button
     Friend WithEvents txtNishabZakatHadiah2 As System.Windows.Forms.TextBox
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
@@ -204,7 +204,7 @@ Partial Public Class FormMain
     Friend WithEvents Label50 As System.Windows.Forms.Label
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents txtNishabEmasZakatNiaga As System.Windows.Forms.TextBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btInfoNishabZakatNiaga As System.Windows.Forms.Button
     Friend WithEvents nudHargaEmas1GrZakatNiaga As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
@@ -246,7 +246,7 @@ Partial Public Class FormMain
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents nudHargaBeras1KgZakatPertanian As System.Windows.Forms.NumericUpDown
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents btInfoNishabZakatPertanian As System.Windows.Forms.Button
     Friend WithEvents tpResultZakatPertanian As System.Windows.Forms.TabPage
     Friend WithEvents CustomPanel23 As UICustomPanel.CustomPanel
     Friend WithEvents CustomPanel22 As UICustomPanel.CustomPanel

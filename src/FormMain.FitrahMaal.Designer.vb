@@ -178,7 +178,7 @@ Partial Class FormMain
         Me.Label37 = New System.Windows.Forms.Label
         Me.Label38 = New System.Windows.Forms.Label
         Me.nudHargaBeras1KgZakatHadiah = New System.Windows.Forms.NumericUpDown
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btInfoNishabZakatHadiah = New System.Windows.Forms.Button
         Me.tpResultZakatHadiah = New System.Windows.Forms.TabPage
         Me.CustomPanel32 = New Zakat_Application_System__ZAKAS_.UICustomPanel.CustomPanel
         Me.CustomPanel33 = New Zakat_Application_System__ZAKAS_.UICustomPanel.CustomPanel
@@ -220,7 +220,7 @@ Partial Class FormMain
         Me.rbJasaKekayaan = New System.Windows.Forms.RadioButton
         Me.GroupBox11 = New System.Windows.Forms.GroupBox
         Me.txtNishabEmasZakatNiaga = New System.Windows.Forms.TextBox
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.btInfoNishabZakatNiaga = New System.Windows.Forms.Button
         Me.nudHargaEmas1GrZakatNiaga = New System.Windows.Forms.NumericUpDown
         Me.Label51 = New System.Windows.Forms.Label
         Me.Label52 = New System.Windows.Forms.Label
@@ -250,7 +250,7 @@ Partial Class FormMain
         Me.Label69 = New System.Windows.Forms.Label
         Me.nudHargaBeras1KgZakatPertanian = New System.Windows.Forms.NumericUpDown
         Me.nudHargaHasilPertanianPerKg = New System.Windows.Forms.NumericUpDown
-        Me.Button6 = New System.Windows.Forms.Button
+        Me.btInfoNishabZakatPertanian = New System.Windows.Forms.Button
         Me.tpResultZakatPertanian = New System.Windows.Forms.TabPage
         Me.CustomPanel23 = New Zakat_Application_System__ZAKAS_.UICustomPanel.CustomPanel
         Me.CustomPanel22 = New Zakat_Application_System__ZAKAS_.UICustomPanel.CustomPanel

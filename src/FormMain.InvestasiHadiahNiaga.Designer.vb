@@ -302,7 +302,7 @@ Partial Class FormMain
         Me.GroupBox9.Controls.Add(Me.Label37)
         Me.GroupBox9.Controls.Add(Me.Label38)
         Me.GroupBox9.Controls.Add(Me.nudHargaBeras1KgZakatHadiah)
-        Me.GroupBox9.Controls.Add(Me.Button1)
+        Me.GroupBox9.Controls.Add(Me.btInfoNishabZakatHadiah)
         Me.GroupBox9.Location = New System.Drawing.Point(19, 18)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(662, 163)
@@ -457,15 +457,15 @@ Partial Class FormMain
         Me.nudHargaBeras1KgZakatHadiah.ThousandsSeparator = True
         Me.nudHargaBeras1KgZakatHadiah.Value = New Decimal(New Integer() {5000, 0, 0, 0})
         '
-        'Button1
+        'btInfoNishabZakatHadiah
         '
-        Me.Button1.BackColor = System.Drawing.Color.LightYellow
-        Me.Button1.BackgroundImage = CType(resources.GetObject("Button1.BackgroundImage"), System.Drawing.Image)
-        Me.Button1.Location = New System.Drawing.Point(12, 20)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(23, 22)
-        Me.Button1.TabIndex = 17
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btInfoNishabZakatHadiah.BackColor = System.Drawing.Color.LightYellow
+        Me.btInfoNishabZakatHadiah.BackgroundImage = CType(resources.GetObject("btInfoNishabZakatHadiah.BackgroundImage"), System.Drawing.Image)
+        Me.btInfoNishabZakatHadiah.Location = New System.Drawing.Point(12, 20)
+        Me.btInfoNishabZakatHadiah.Name = "btInfoNishabZakatHadiah"
+        Me.btInfoNishabZakatHadiah.Size = New System.Drawing.Size(23, 22)
+        Me.btInfoNishabZakatHadiah.TabIndex = 17
+        Me.btInfoNishabZakatHadiah.UseVisualStyleBackColor = False
         '
         'tpResultZakatHadiah
         '
@@ -912,7 +912,7 @@ Partial Class FormMain
         'GroupBox11
         '
         Me.GroupBox11.Controls.Add(Me.txtNishabEmasZakatNiaga)
-        Me.GroupBox11.Controls.Add(Me.Button2)
+        Me.GroupBox11.Controls.Add(Me.btInfoNishabZakatNiaga)
         Me.GroupBox11.Controls.Add(Me.nudHargaEmas1GrZakatNiaga)
         Me.GroupBox11.Controls.Add(Me.Label51)
         Me.GroupBox11.Controls.Add(Me.Label52)
@@ -935,15 +935,15 @@ Partial Class FormMain
         Me.txtNishabEmasZakatNiaga.Text = "0"
         Me.txtNishabEmasZakatNiaga.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Button2
+        'btInfoNishabZakatNiaga
         '
-        Me.Button2.BackColor = System.Drawing.Color.LightYellow
-        Me.Button2.BackgroundImage = CType(resources.GetObject("Button2.BackgroundImage"), System.Drawing.Image)
-        Me.Button2.Location = New System.Drawing.Point(13, 20)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(23, 22)
-        Me.Button2.TabIndex = 16
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.btInfoNishabZakatNiaga.BackColor = System.Drawing.Color.LightYellow
+        Me.btInfoNishabZakatNiaga.BackgroundImage = CType(resources.GetObject("btInfoNishabZakatNiaga.BackgroundImage"), System.Drawing.Image)
+        Me.btInfoNishabZakatNiaga.Location = New System.Drawing.Point(13, 20)
+        Me.btInfoNishabZakatNiaga.Name = "btInfoNishabZakatNiaga"
+        Me.btInfoNishabZakatNiaga.Size = New System.Drawing.Size(23, 22)
+        Me.btInfoNishabZakatNiaga.TabIndex = 16
+        Me.btInfoNishabZakatNiaga.UseVisualStyleBackColor = False
     End Sub
 
 End Class

@@ -242,7 +242,7 @@ Partial Class FormMain
         Me.GroupBox18.Controls.Add(Me.Label69)
         Me.GroupBox18.Controls.Add(Me.nudHargaBeras1KgZakatPertanian)
         Me.GroupBox18.Controls.Add(Me.nudHargaHasilPertanianPerKg)
-        Me.GroupBox18.Controls.Add(Me.Button6)
+        Me.GroupBox18.Controls.Add(Me.btInfoNishabZakatPertanian)
         Me.GroupBox18.Location = New System.Drawing.Point(18, 18)
         Me.GroupBox18.Name = "GroupBox18"
         Me.GroupBox18.Size = New System.Drawing.Size(404, 180)
@@ -334,15 +334,15 @@ Partial Class FormMain
         Me.nudHargaHasilPertanianPerKg.ThousandsSeparator = True
         Me.nudHargaHasilPertanianPerKg.Value = New Decimal(New Integer() {5000, 0, 0, 0})
         '
-        'Button6
+        'btInfoNishabZakatPertanian
         '
-        Me.Button6.BackColor = System.Drawing.Color.LightYellow
-        Me.Button6.BackgroundImage = CType(resources.GetObject("Button6.BackgroundImage"), System.Drawing.Image)
-        Me.Button6.Location = New System.Drawing.Point(12, 20)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(23, 22)
-        Me.Button6.TabIndex = 17
-        Me.Button6.UseVisualStyleBackColor = False
+        Me.btInfoNishabZakatPertanian.BackColor = System.Drawing.Color.LightYellow
+        Me.btInfoNishabZakatPertanian.BackgroundImage = CType(resources.GetObject("btInfoNishabZakatPertanian.BackgroundImage"), System.Drawing.Image)
+        Me.btInfoNishabZakatPertanian.Location = New System.Drawing.Point(12, 20)
+        Me.btInfoNishabZakatPertanian.Name = "btInfoNishabZakatPertanian"
+        Me.btInfoNishabZakatPertanian.Size = New System.Drawing.Size(23, 22)
+        Me.btInfoNishabZakatPertanian.TabIndex = 17
+        Me.btInfoNishabZakatPertanian.UseVisualStyleBackColor = False
         '
         'tpResultZakatPertanian
         '
