@@ -90,16 +90,16 @@ Public Class CCurrency
         End If
         'extract decimal
         Dim csd As String = ""
-        Dim sepator As String = "."
+        Dim separator As String = "."
         If (number.Contains(".")) Then
-            sepator = ","
+            separator = ","
             ' Only the text after the first mark is kept as the fraction, as it is, so its
             ' leading zeros stay and it is not grouped.
             csd = Split(number, ".")(1)
             csd = "." & csd
             number = Split(number, ".")(0)
         ElseIf (number.Contains(",")) Then
-            sepator = "."
+            separator = "."
             csd = Split(number, ",")(1)
             csd = "," & csd
             number = Split(number, ",")(0)
@@ -126,11 +126,11 @@ Public Class CCurrency
         Dim part = 0
         q -= 1
         If (r <> 0) Then
-            buff &= number.Substring(part, r) & sepator
+            buff &= number.Substring(part, r) & separator
             part += r
         End If
         For index = 1 To q
-            buff &= number.Substring(part, 3) & sepator
+            buff &= number.Substring(part, 3) & separator
             part += 3
         Next
         buff &= number.Substring(part, 3)

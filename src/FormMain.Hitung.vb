@@ -564,7 +564,7 @@ Partial Public Class FormMain
         txtJumlahEmasDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahEmasDlmGr.Value * nudHargaEmas1Gr.Value), ",", ".")
     End Sub
 
-    Private Sub nudJumlahPerakDlm1Gr_ValueChanged(sender As Object, e As EventArgs) Handles nudJumlahPerakDlmGr.ValueChanged
+    Private Sub nudJumlahPerakDlmGr_ValueChanged(sender As Object, e As EventArgs) Handles nudJumlahPerakDlmGr.ValueChanged
         txtJumlahPerakDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahPerakDlmGr.Value * nudHargaPerak1Gr.Value), ",", ".")
     End Sub
 
@@ -573,10 +573,10 @@ Partial Public Class FormMain
         ' FormatDigitGrouping and RemoveFormatDigitGrouping agree on "," as the grouping mark.
         Dim EmasDlmMataUang = CCurrency.RemoveFormatDigitGrouping(txtJumlahEmasDlmMataUang.Text, ",")
         Dim PerakDlmMataUang = CCurrency.RemoveFormatDigitGrouping(txtJumlahPerakDlmMataUang.Text, ",")
-        Dim JumlaLogamMuliaDalam = CDbl(nudJumlahLogamMuliaDll.Value)
+        Dim JumlahLogamMuliaDll = CDbl(nudJumlahLogamMuliaDll.Value)
         ' Writing this total fires txtJumlahTotalLogamMulia_TextChanged, which recomputes the
         ' overall wealth.
-        txtJumlahTotalLogamMulia.Text = CCurrency.FormatDigitGrouping(EmasDlmMataUang + PerakDlmMataUang + JumlaLogamMuliaDalam, ",", ".")
+        txtJumlahTotalLogamMulia.Text = CCurrency.FormatDigitGrouping(EmasDlmMataUang + PerakDlmMataUang + JumlahLogamMuliaDll, ",", ".")
     End Sub
 
     Private Sub txtJumlahEmasDlmMataUang_TextChanged(sender As Object, e As EventArgs) Handles txtJumlahEmasDlmMataUang.TextChanged
