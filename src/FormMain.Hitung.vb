@@ -323,9 +323,9 @@ Partial Public Class FormMain
             sbResult.Append("Jumlah Kekayaan Bersih = " & txtTotalKekayaanBersih.Text & vbCrLf)
         Else
             If rbJasaKekayaan.Checked Then
-                sbResult.Append("Jumlah Kekayaan = " & CCurrency.FormatDigitGrouping(CDbl(nudJasaKekayaan.Value), ",", ".") & vbCrLf)
+                sbResult.Append("Jumlah Kekayaan = " & CCurrency.FormatDigitGrouping(nudJasaKekayaan.Value, ",", ".") & vbCrLf)
             Else
-                sbResult.Append("Jumlah Pendapatan Bersih = " & CCurrency.FormatDigitGrouping(CDbl(nudJasaPendapatanBersih.Value), ",", ".") & vbCrLf)
+                sbResult.Append("Jumlah Pendapatan Bersih = " & CCurrency.FormatDigitGrouping(nudJasaPendapatanBersih.Value, ",", ".") & vbCrLf)
             End If
         End If
 
@@ -351,11 +351,11 @@ Partial Public Class FormMain
             Else
                 If rbJasaKekayaan.Checked Then
                     sbResult.Append("= 2.5% x Kekayaan" & vbCrLf)
-                    sbResult.Append("= 2.5% x " & CCurrency.FormatDigitGrouping(CDbl(nudJasaKekayaan.Value), ",", ".") & vbCrLf)
+                    sbResult.Append("= 2.5% x " & CCurrency.FormatDigitGrouping(nudJasaKekayaan.Value, ",", ".") & vbCrLf)
                     sbResult.Append("= " & CCurrency.FormatDigitGrouping(ZakatNiagaJasa, ",", "."))
                 Else
                     sbResult.Append("= 10% x Pendapatan Bersih" & vbCrLf)
-                    sbResult.Append("= 10% x " & CCurrency.FormatDigitGrouping(CDbl(nudJasaPendapatanBersih.Value), ",", ".") & vbCrLf)
+                    sbResult.Append("= 10% x " & CCurrency.FormatDigitGrouping(nudJasaPendapatanBersih.Value, ",", ".") & vbCrLf)
                     sbResult.Append("= " & CCurrency.FormatDigitGrouping(ZakatNiagaJasa, ",", "."))
                 End If
             End If
@@ -520,21 +520,21 @@ Partial Public Class FormMain
         ' The gold nishab is 85 grams at the entered price per gram. At 1,000,000 per gram it is
         ' 85,000,000. The gold holding's money value is refreshed here too, because it depends on
         ' the same price.
-        txtNishabEmas.Text = CCurrency.FormatDigitGrouping(CDbl(85 * nudHargaEmas1Gr.Value), ",", ".")
-        txtJumlahEmasDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahEmasDlmGr.Value * nudHargaEmas1Gr.Value), ",", ".")
+        txtNishabEmas.Text = CCurrency.FormatDigitGrouping(85 * nudHargaEmas1Gr.Value, ",", ".")
+        txtJumlahEmasDlmMataUang.Text = CCurrency.FormatDigitGrouping(nudJumlahEmasDlmGr.Value * nudHargaEmas1Gr.Value, ",", ".")
     End Sub
 
     Private Sub nudHargaPerak1Gr_ValueChanged(sender As Object, e As EventArgs) Handles nudHargaPerak1Gr.ValueChanged
         ' The silver nishab is 595 grams at the entered price per gram. The silver holding's value
         ' is refreshed for the same reason.
-        txtNishabPerak.Text = CCurrency.FormatDigitGrouping(CDbl(595 * nudHargaPerak1Gr.Value), ",", ".")
-        txtJumlahPerakDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahPerakDlmGr.Value * nudHargaPerak1Gr.Value), ",", ".")
+        txtNishabPerak.Text = CCurrency.FormatDigitGrouping(595 * nudHargaPerak1Gr.Value, ",", ".")
+        txtJumlahPerakDlmMataUang.Text = CCurrency.FormatDigitGrouping(nudJumlahPerakDlmGr.Value * nudHargaPerak1Gr.Value, ",", ".")
     End Sub
 
     Private Sub Hitung_TotalUangSimpanan()
         ' Savings total = cash + savings account + deposits + receivables + other. Writing it to
         ' the text box triggers the overall wealth total through its TextChanged handler.
-        txtJumlahTotalUangSimpanan.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahUangTunai.Value + nudJumlahUangTabungan.Value + nudJumlahUangDeposito.Value + nudJumlahPiutang.Value + nudJumlahUangSimpananDll.Value), ",", ".")
+        txtJumlahTotalUangSimpanan.Text = CCurrency.FormatDigitGrouping(nudJumlahUangTunai.Value + nudJumlahUangTabungan.Value + nudJumlahUangDeposito.Value + nudJumlahPiutang.Value + nudJumlahUangSimpananDll.Value, ",", ".")
     End Sub
 
     Private Sub nudJumlahUangTunai_ValueChanged(sender As Object, e As EventArgs) Handles nudJumlahUangTunai.ValueChanged
@@ -561,11 +561,11 @@ Partial Public Class FormMain
     Private Sub nudJumlahEmasDlmGr_ValueChanged(sender As Object, e As EventArgs) Handles nudJumlahEmasDlmGr.ValueChanged
         ' The value of gold held is grams × price per gram. For example, 10 g at 1,000,000 gives
         ' 10,000,000. The text change then feeds the precious-metals total.
-        txtJumlahEmasDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahEmasDlmGr.Value * nudHargaEmas1Gr.Value), ",", ".")
+        txtJumlahEmasDlmMataUang.Text = CCurrency.FormatDigitGrouping(nudJumlahEmasDlmGr.Value * nudHargaEmas1Gr.Value, ",", ".")
     End Sub
 
     Private Sub nudJumlahPerakDlmGr_ValueChanged(sender As Object, e As EventArgs) Handles nudJumlahPerakDlmGr.ValueChanged
-        txtJumlahPerakDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudJumlahPerakDlmGr.Value * nudHargaPerak1Gr.Value), ",", ".")
+        txtJumlahPerakDlmMataUang.Text = CCurrency.FormatDigitGrouping(nudJumlahPerakDlmGr.Value * nudHargaPerak1Gr.Value, ",", ".")
     End Sub
 
     Private Sub Hitung_TotalLogamMulia()
@@ -636,24 +636,24 @@ Partial Public Class FormMain
     Private Sub nudHargaBeras1kg_ValueChanged(sender As Object, e As EventArgs) Handles nudHargaBeras1kg.ValueChanged
         ' The professional-income nishab is 520 kg of rice at the entered price. At 10,000 per kg
         ' it is 5,200,000.
-        txtNishabZakatProfesi.Text = CCurrency.FormatDigitGrouping(CDbl(520 * nudHargaBeras1kg.Value), ",", ".")
+        txtNishabZakatProfesi.Text = CCurrency.FormatDigitGrouping(520 * nudHargaBeras1kg.Value, ",", ".")
     End Sub
 
     Private Sub nudPendapatanPerBulan_ValueChanged(sender As Object, e As EventArgs) Handles nudPendapatanPerBulan.ValueChanged
         ' The yearly income is 12 × the monthly income. Writing it fires the TextChanged handler
         ' that recomputes net income.
-        txtPendapatanPerTahun.Text = CCurrency.FormatDigitGrouping(CDbl(12 * nudPendapatanPerBulan.Value), ",", ".")
+        txtPendapatanPerTahun.Text = CCurrency.FormatDigitGrouping(12 * nudPendapatanPerBulan.Value, ",", ".")
     End Sub
 
     Private Sub nudPengeluaranPerBulan_ValueChanged(sender As Object, e As EventArgs) Handles nudPengeluaranPerBulan.ValueChanged
-        txtPengeluaranPerTahun.Text = CCurrency.FormatDigitGrouping(CDbl(12 * nudPengeluaranPerBulan.Value), ",", ".")
+        txtPengeluaranPerTahun.Text = CCurrency.FormatDigitGrouping(12 * nudPengeluaranPerBulan.Value, ",", ".")
     End Sub
 
     Private Sub Hitung_PendapatanBersih()
         ' Net income per month is income minus expenses and can be negative. The yearly figure is
         ' 12 times that. For example, (8,000,000 − 3,000,000) × 12 = 60,000,000.
-        txtPendapatanBersihPerBulan.Text = CCurrency.FormatDigitGrouping(CDbl((nudPendapatanPerBulan.Value - nudPengeluaranPerBulan.Value)), ",", ".")
-        txtPendapatanBersihPerTahun.Text = CCurrency.FormatDigitGrouping(CDbl(12 * (nudPendapatanPerBulan.Value - nudPengeluaranPerBulan.Value)), ",", ".")
+        txtPendapatanBersihPerBulan.Text = CCurrency.FormatDigitGrouping(nudPendapatanPerBulan.Value - nudPengeluaranPerBulan.Value, ",", ".")
+        txtPendapatanBersihPerTahun.Text = CCurrency.FormatDigitGrouping(12 * (nudPendapatanPerBulan.Value - nudPengeluaranPerBulan.Value), ",", ".")
     End Sub
 
     ''' <summary>
@@ -693,7 +693,7 @@ Partial Public Class FormMain
     Private Sub nudHargaBerasPerKgZakatInvestasi_ValueChanged(sender As Object, e As EventArgs) Handles nudHargaBerasPerKgZakatInvestasi.ValueChanged
         ' The investment nishab is 750 kg of rice at the entered price. At 10,000 per kg it is
         ' 7,500,000.
-        txtNishabZakatInvestasi.Text = CCurrency.FormatDigitGrouping(CDbl(750 * nudHargaBerasPerKgZakatInvestasi.Value), ",", ".")
+        txtNishabZakatInvestasi.Text = CCurrency.FormatDigitGrouping(750 * nudHargaBerasPerKgZakatInvestasi.Value, ",", ".")
     End Sub
 
 End Class

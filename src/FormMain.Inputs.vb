@@ -30,7 +30,7 @@ Partial Public Class FormMain
     '--------------------------------------------------------------------------------
     Private Sub nudHargaEmas1GrZakatHadiah_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHargaEmas1GrZakatHadiah.ValueChanged
         'Hitung nilai nishab zakat hadiah berupa emas murni. 85gr x harga emas 1 gram. 
-        txtNishabEmasZakatHadiah.Text = CCurrency.FormatDigitGrouping(CDbl(85 * nudHargaEmas1GrZakatHadiah.Value), ",", ".")
+        txtNishabEmasZakatHadiah.Text = CCurrency.FormatDigitGrouping(85 * nudHargaEmas1GrZakatHadiah.Value, ",", ".")
     End Sub
 
     '--------------------------------------------------------------------------------
@@ -38,8 +38,8 @@ Partial Public Class FormMain
         'Hitung nilai nishab zakat hadiah berupa beras/biji-bijian.
         'Nishab I: 520kg x harga beras 1 kg
         'Nishab II: 750kg x harga beras 1 kg 
-        txtNishabZakatHadiah1.Text = CCurrency.FormatDigitGrouping(CDbl(520 * nudHargaBeras1KgZakatHadiah.Value), ",", ".")
-        txtNishabZakatHadiah2.Text = CCurrency.FormatDigitGrouping(CDbl(750 * nudHargaBeras1KgZakatHadiah.Value), ",", ".")
+        txtNishabZakatHadiah1.Text = CCurrency.FormatDigitGrouping(520 * nudHargaBeras1KgZakatHadiah.Value, ",", ".")
+        txtNishabZakatHadiah2.Text = CCurrency.FormatDigitGrouping(750 * nudHargaBeras1KgZakatHadiah.Value, ",", ".")
     End Sub
 
 #End Region
@@ -49,14 +49,14 @@ Partial Public Class FormMain
     '--------------------------------------------------------------------------------
     Private Sub nudHargaEmas1GrZakatNiaga_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHargaEmas1GrZakatNiaga.ValueChanged
         'Hitung nilai nishab zakat niaga berupa emas murni. 85gr x harga emas 1 gram. 
-        txtNishabEmasZakatNiaga.Text = CCurrency.FormatDigitGrouping(CDbl(85 * nudHargaEmas1GrZakatNiaga.Value), ",", ".")
+        txtNishabEmasZakatNiaga.Text = CCurrency.FormatDigitGrouping(85 * nudHargaEmas1GrZakatNiaga.Value, ",", ".")
     End Sub
 
     '--------------------------------------------------------------------------------
     Private Sub Hitung_TotalKekayaan()
         'HITUNG TOTAL KEKAYAAN YANG DIZAKATI
         '======================================================================================================
-        txtTotalKekayaan.Text = CCurrency.FormatDigitGrouping(CDbl(nudModalDiputar.Value + nudKeuntungan.Value + nudPiutang.Value), ",", ".")
+        txtTotalKekayaan.Text = CCurrency.FormatDigitGrouping(nudModalDiputar.Value + nudKeuntungan.Value + nudPiutang.Value, ",", ".")
     End Sub
 
     '--------------------------------------------------------------------------------
@@ -80,7 +80,7 @@ Partial Public Class FormMain
     Private Sub Hitung_TotalKerugian()
         'HITUNG TOTAL KERUGIAN YANG DIZAKATI
         '======================================================================================================
-        txtTotalKerugian.Text = CCurrency.FormatDigitGrouping(CDbl(nudHutang.Value + nudKerugian.Value), ",", ".")
+        txtTotalKerugian.Text = CCurrency.FormatDigitGrouping(nudHutang.Value + nudKerugian.Value, ",", ".")
     End Sub
 
     '--------------------------------------------------------------------------------
@@ -160,7 +160,7 @@ Partial Public Class FormMain
     Private Sub nudHargaBeras1KgZakatPertanian_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHargaBeras1KgZakatPertanian.ValueChanged
         'Hitung nilai nishab zakat pertanian.
         'Nishab: 750kg x harga beras 1 kg 
-        txtNishabZakatPertanian.Text = CCurrency.FormatDigitGrouping(CDbl(750 * nudHargaBeras1KgZakatPertanian.Value), ",", ".")
+        txtNishabZakatPertanian.Text = CCurrency.FormatDigitGrouping(750 * nudHargaBeras1KgZakatPertanian.Value, ",", ".")
 
         'Nilai nishab zakat dalam satuan kg
         Hitung_NishabZakatPertanian()
@@ -179,7 +179,7 @@ Partial Public Class FormMain
         ' with rice at 12,000 and the crop at 6,000 per kg, 12,000 / 6,000 x 750 = 1,500 kg. A
         ' zero crop price makes this Double division give Infinity, or NaN if both prices are
         ' zero, rather than raise an exception.
-        txtNishabZakatHasilPertanianDlmKg.Text = CCurrency.FormatDigitGrouping(CDbl(Math.Round((dblHargaBeras1KgZakatPertanian / dblHargaHasilPertanianPerKg * 750), 2)), ",", ".")
+        txtNishabZakatHasilPertanianDlmKg.Text = CCurrency.FormatDigitGrouping(Math.Round((dblHargaBeras1KgZakatPertanian / dblHargaHasilPertanianPerKg * 750), 2), ",", ".")
 
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class FormMain
     '--------------------------------------------------------------------------------
     Private Sub nudHasilPertanianDlmKg_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudHasilPertanianDlmKg.ValueChanged, nudHargaHasilPertanianPerKg.ValueChanged
         'Hitung Hasil Pertanian Dalam Mata Uang
-        txtHasilPertanianDlmMataUang.Text = CCurrency.FormatDigitGrouping(CDbl(nudHasilPertanianDlmKg.Value * nudHargaHasilPertanianPerKg.Value), ",", ".")
+        txtHasilPertanianDlmMataUang.Text = CCurrency.FormatDigitGrouping(nudHasilPertanianDlmKg.Value * nudHargaHasilPertanianPerKg.Value, ",", ".")
     End Sub
 
     '--------------------------------------------------------------------------------

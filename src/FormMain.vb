@@ -228,7 +228,7 @@ Partial Public Class FormMain
 
             sbData.Append("= 3.5 x " & CCurrency.FormatDigitGrouping(HargaBeras, ",", ".") & " x " & JumlahOrang & vbCrLf)
 
-            sbData.Append("= " & CCurrency.FormatDigitGrouping((ZakatFitrah), ",", "."))
+            sbData.Append("= " & CCurrency.FormatDigitGrouping(ZakatFitrah, ",", "."))
 
             sbData.Append(vbCrLf)
             sbData.Append(vbCrLf)
