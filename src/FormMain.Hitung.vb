@@ -264,7 +264,6 @@ Partial Public Class FormMain
 
         Dim TotalAset As Double = 0.0
         Dim TotalAsetJasa As Double = 0.0
-        Dim TotalAsetPendapatanBersihJasa As Double = 0.0
 
         Dim ZakatNiaga As Double = 0.0
         Dim ZakatNiagaJasa As Double = 0.0
@@ -293,7 +292,6 @@ Partial Public Class FormMain
             ' The radio button picks wealth or net income as the base. IIf evaluates both values
             ' and returns Object, which is converted to Double on assignment.
             TotalAsetJasa = IIf(rbJasaKekayaan.Checked, nudJasaKekayaan.Value, nudJasaPendapatanBersih.Value)
-            TotalAsetPendapatanBersihJasa = TotalAsetJasa
             If NishabEmas > TotalAsetJasa Then
                 ZakatNiagaJasa = 0.0
                 ZakatNiagaDanSejenisnya = 0.0
@@ -508,8 +506,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub btInfoNishabZakatMaal_Click(sender As Object, e As EventArgs) Handles btInfoNishabZakatMaal.Click
-        Dim fileName = "\Data\NishabZakatMaal.txt"
-        Dim fileText = GetTextData(fileName)
+        Dim fileText = GetTextData("\Data\NishabZakatMaal.txt")
         ' The dialog title is taken from the text of the currently selected main tab.
         Dim dlg = New FormShowText(Me, Me.TCMAIN.SelectedTab.Text, fileText, False)
         dlg.Show()
@@ -626,8 +623,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub btInfoNishabZakatProfesi_Click(sender As Object, e As EventArgs) Handles btInfoNishabZakatProfesi.Click
-        Dim fileName = "\Data\NishabZakatProfesi.txt"
-        Dim fileText = GetTextData(fileName)
+        Dim fileText = GetTextData("\Data\NishabZakatProfesi.txt")
         Dim dlg = New FormShowText(Me, Me.TCMAIN.SelectedTab.Text, fileText, False)
         dlg.Show()
         ChildForm = dlg
@@ -683,8 +679,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub btInfoNishabZakatInvestasi_Click(sender As Object, e As EventArgs) Handles btInfoNishabZakatInvestasi.Click
-        Dim fileName = "\Data\NishabZakatInvestasi.txt"
-        Dim fileText = GetTextData(fileName)
+        Dim fileText = GetTextData("\Data\NishabZakatInvestasi.txt")
         Dim dlg = New FormShowText(Me, Me.TCMAIN.SelectedTab.Text, fileText, False)
         dlg.Show()
         ChildForm = dlg

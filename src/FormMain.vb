@@ -54,14 +54,10 @@ Partial Public Class FormMain
     ''' </summary>
     Private Function GetTextData(ByVal FileName As String) As String
 
-        Dim RelativePathFile As String = FileName
         Dim AbsPathFile As String = ""
-        Dim result As String = ""
         '-----
-        AbsPathFile = IO.Directory.GetParent(Application.ExecutablePath).FullName & RelativePathFile
-        result = IO.File.ReadAllText(AbsPathFile)
-
-        Return result
+        AbsPathFile = IO.Directory.GetParent(Application.ExecutablePath).FullName & FileName
+        Return IO.File.ReadAllText(AbsPathFile)
     End Function
 
     Private Sub btToolTipZakatFitrah_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btToolTipZakatFitrah.Click
