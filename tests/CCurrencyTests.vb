@@ -1,4 +1,4 @@
-''' <summary>Jobs 19 and 20: CCurrency formatting and amounts in words.</summary>
+''' <summary>CCurrency formatting and amounts in words.</summary>
 Public Class CCurrencyTests
 
     <Fact>
@@ -71,7 +71,7 @@ Public Class CCurrencyTests
 
 End Class
 
-''' <summary>Job 21: the export type names.</summary>
+''' <summary>The export type names.</summary>
 Public Class CDefinedTests
 
     <Fact>

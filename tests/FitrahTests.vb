@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 4: zakat fitrah, fidyah and both.</summary>
+''' <summary>Zakat fitrah, fidyah and both.</summary>
 Public Class FitrahTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 12: zakat hadiah.</summary>
+''' <summary>Zakat hadiah.</summary>
 Public Class HadiahTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 11: zakat investasi.</summary>
+''' <summary>Zakat investasi.</summary>
 Public Class InvestasiTests
 
     <Fact>

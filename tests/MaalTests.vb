@@ -1,4 +1,4 @@
-''' <summary>Jobs 5 to 8: zakat maal inputs, savings, metals and both.</summary>
+''' <summary>Zakat maal inputs, savings, metals and both.</summary>
 Public Class MaalTests
 
     Private Shared Sub FillMaal(ByVal f As Form)

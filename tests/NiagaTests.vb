@@ -1,4 +1,4 @@
-''' <summary>Jobs 13 and 14: zakat perniagaan.</summary>
+''' <summary>Zakat perniagaan.</summary>
 Public Class NiagaTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 15: zakat pertanian.</summary>
+''' <summary>Zakat pertanian.</summary>
 Public Class PertanianTests
 
     <Fact>

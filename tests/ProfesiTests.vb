@@ -1,4 +1,4 @@
-''' <summary>Jobs 9 and 10: zakat profesi.</summary>
+''' <summary>Zakat profesi.</summary>
 Public Class ProfesiTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>Jobs 1, 16, 17 and 18: the main window, the information and about windows, Exit.</summary>
+''' <summary>The main window, the information and about windows, Exit.</summary>
 Public Class WindowTests
 
     <Fact>
